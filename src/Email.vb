@@ -40,16 +40,16 @@ Public Class Email
         Dim newList As List(Of Email) = Nothing
         Dim idd As Integer
         If Not IsNothing(json) Then
-            newList = JsonConvert.DeserializeObject(Of List(Of Email))(json)
-            idd = newList.Count
+            newList = If(JsonConvert.DeserializeObject(Of List(Of Email))(json), New List(Of Email))
+            idd = If(newList.Count = 0, 0, newList.Max(Function(m) m.id) + 1)
         End If
-        ' The new id is the current entry count, so a list of 3 entries gives id 3.
+        ' The new id is one more than the highest id held, so ids stay unique after a delete.
         newEmail(idd, Edesp)
         '*******
         Dim json2 As String = File.ReadAllText(patchArticle)
         Dim newList2 As List(Of Email) = Nothing
         If Not IsNothing(json2) Then
-            newList2 = JsonConvert.DeserializeObject(Of List(Of Email))(json2)
+            newList2 = If(JsonConvert.DeserializeObject(Of List(Of Email))(json2), New List(Of Email))
         End If
 
         '****
@@ -64,7 +64,7 @@ Public Class Email
         Dim json As String = File.ReadAllText(linad)
         Dim dst As New DataSet1
         Dim dtt As New DataSet1.DataTable1DataTable
-        Dim Objs As List(Of Email) = JsonConvert.DeserializeObject(Of List(Of Email))(json)
+        Dim Objs As List(Of Email) = If(JsonConvert.DeserializeObject(Of List(Of Email))(json), New List(Of Email))
         Dim conc As Integer = 0
         For Each s As Email In Objs
             dtt.AddDataTable1Row(CStr(s.id), s.Edes)
@@ -77,7 +77,7 @@ Public Class Email
         Dim json As String = File.ReadAllText(patchArticle)
         Dim newList As List(Of Email) = Nothing
         If Not IsNothing(json) Then
-            newList = JsonConvert.DeserializeObject(Of List(Of Email))(json)
+            newList = If(JsonConvert.DeserializeObject(Of List(Of Email))(json), New List(Of Email))
         End If
         ' artid is a zero-based list position, not an id; out of range throws.
         newList.RemoveAt(artid)

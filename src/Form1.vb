@@ -24,7 +24,7 @@ Public Class Form1
     End Sub
 
     Private Sub MetroButton2_Click(sender As Object, e As EventArgs) Handles MetroButton2.Click
-        ' The row's position in the list, which supprimerMail removes; ids can repeat after a delete.
+        ' The row's position in the list, which supprimerMail removes.
         Dim em As New Email
         em.supprimerMail(DataGridView1.CurrentRow.Index, fichier)
         afficher()

@@ -23,7 +23,9 @@ Public Class Parametre
             PictureBox1.ImageLocation = OpenFileDialog1.FileName
             ' File.Copy here does not overwrite, so an existing Logo.png is deleted first;
             ' otherwise a second logo pick would fail. The folder in dest must already exist.
-            If File.Exists(Path.Combine(dest, "Logo.png")) Then
+            If String.Equals(Path.GetFullPath(OpenFileDialog1.FileName), Path.GetFullPath(Path.Combine(dest, "Logo.png")), StringComparison.OrdinalIgnoreCase) Then
+                ' The stored logo itself was picked: it is already in place.
+            ElseIf File.Exists(Path.Combine(dest, "Logo.png")) Then
                 File.Delete(Path.Combine(dest, "Logo.png"))
                 File.Copy(OpenFileDialog1.FileName, Path.Combine(dest, "Logo.png"))
             Else

@@ -50,16 +50,25 @@ Public Class MailingTests
 
     <Fact>
     Public Sub Form1_DeletesTheSelectedRowByPosition()
-        ' After a delete the next id is the entry count again, so ids repeat: the row's position counts.
+        ' The next id is one more than the highest, so none repeats after a delete; the row's position counts.
         Dim f = NouvelleListe("a@x.fr", "b@x.fr", "c@x.fr")
         f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
         f.MetroButton2.PerformClick()
         f.tx_mail.Text = "d@x.fr"
         f.MetroButton1.PerformClick()
-        Assert.Equal({"1 b@x.fr", "2 c@x.fr", "2 d@x.fr"}, Lignes(f))
+        Assert.Equal({"1 b@x.fr", "2 c@x.fr", "3 d@x.fr"}, Lignes(f))
         f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
         f.MetroButton2.PerformClick()
-        Assert.Equal({"2 c@x.fr", "2 d@x.fr"}, Lignes(f))
+        Assert.Equal({"2 c@x.fr", "3 d@x.fr"}, Lignes(f))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Form1_OpensAnEmptyFileAsAnEmptyList_AndAddsToIt()
+        Directory.CreateDirectory(Path.GetDirectoryName(fichier))
+        File.WriteAllText(fichier, "")
+        Dim f = NouvelleListe("a@x.fr")
+        Assert.Equal({"0 a@x.fr"}, Lignes(f))
         f.Close()
     End Sub
 
