@@ -1,21 +1,21 @@
 Imports Newtonsoft.Json
 Imports System.IO
 Public Class Email
-    Private aid As Integer
-    Private Edes As String
+    Private _id As Integer
+    Private _designation As String
 
     Public Property id As Integer
         Get
-            Return aid
+            Return _id
         End Get
         Set(value As Integer)
-            aid = value
+            _id = value
         End Set
     End Property
 
     Public Property designation As String
         Get
-            Return Edes
+            Return _designation
         End Get
         Set(value As String)
             ' In Visual Basic an empty string equals Nothing here, so "" is refused too and the
@@ -23,66 +23,62 @@ Public Class Email
             If value = Nothing Then
                 MsgBox("Réf ne peu pas etre null.")
             Else
-                Edes = value
+                _designation = value
             End If
         End Set
     End Property
 
-    Public Sub newEmail(ByVal ida As Integer, ByVal Edesp As String)
-        id = ida
+    Public Sub newEmail(ByVal newId As Integer, ByVal newDesignation As String)
+        id = newId
         ' Writes the field directly, so the empty check in designation does not apply.
-        Edes = Edesp
+        _designation = newDesignation
     End Sub
 
-    Public Function insertEmail(ByVal Edesp As String, ByVal patchArticle As String) As Boolean
+    Public Function insertEmail(ByVal newDesignation As String, ByVal listPath As String) As Boolean
 
-        Dim json As String = File.ReadAllText(patchArticle)
+        Dim json As String = File.ReadAllText(listPath)
         Dim newList As List(Of Email) = Nothing
-        Dim idd As Integer
+        Dim newId As Integer
         If Not IsNothing(json) Then
             newList = If(JsonConvert.DeserializeObject(Of List(Of Email))(json), New List(Of Email))
-            idd = If(newList.Count = 0, 0, newList.Max(Function(m) m.id) + 1)
+            newId = If(newList.Count = 0, 0, newList.Max(Function(m) m.id) + 1)
         End If
         ' The new id is one more than the highest id held, so ids stay unique after a delete.
-        newEmail(idd, Edesp)
-        '*******
-        Dim json2 As String = File.ReadAllText(patchArticle)
+        newEmail(newId, newDesignation)
+        Dim json2 As String = File.ReadAllText(listPath)
         Dim newList2 As List(Of Email) = Nothing
         If Not IsNothing(json2) Then
             newList2 = If(JsonConvert.DeserializeObject(Of List(Of Email))(json2), New List(Of Email))
         End If
 
-        '****
         newList2.Add(Me)
         ' Only the public properties id and designation are written to the file.
         Dim newjson = JsonConvert.SerializeObject(newList2)
-        File.WriteAllText(patchArticle, newjson)
+        File.WriteAllText(listPath, newjson)
         Return True
     End Function
 
-    Public Function getAllMail(ByVal linad As String) As DataSet1.DataTable1DataTable
-        Dim json As String = File.ReadAllText(linad)
-        Dim dst As New DataSet1
+    Public Function getAllMail(ByVal listPath As String) As DataSet1.DataTable1DataTable
+        Dim json As String = File.ReadAllText(listPath)
         Dim dtt As New DataSet1.DataTable1DataTable
         Dim Objs As List(Of Email) = If(JsonConvert.DeserializeObject(Of List(Of Email))(json), New List(Of Email))
-        Dim conc As Integer = 0
         For Each s As Email In Objs
-            dtt.AddDataTable1Row(CStr(s.id), s.Edes)
+            dtt.AddDataTable1Row(CStr(s.id), s._designation)
         Next
         Return dtt
     End Function
 
-    Public Function supprimerMail(artid As Integer, ByVal patchArticle As String) As Boolean
+    Public Function supprimerMail(position As Integer, ByVal listPath As String) As Boolean
 
-        Dim json As String = File.ReadAllText(patchArticle)
+        Dim json As String = File.ReadAllText(listPath)
         Dim newList As List(Of Email) = Nothing
         If Not IsNothing(json) Then
             newList = If(JsonConvert.DeserializeObject(Of List(Of Email))(json), New List(Of Email))
         End If
-        ' artid is a zero-based list position, not an id; out of range throws.
-        newList.RemoveAt(artid)
+        ' position counts from 0 in the list and is not an id; out of range throws.
+        newList.RemoveAt(position)
         Dim newjson = JsonConvert.SerializeObject(newList)
-        File.WriteAllText(patchArticle, newjson)
+        File.WriteAllText(listPath, newjson)
         Return True
     End Function
 
