@@ -3,8 +3,7 @@ Imports System.IO
 Public Class Parametre
     Private dest As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "MailingServices")
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim a = ColorDialog1.ShowDialog()
-        If a = Windows.Forms.DialogResult.OK Then
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The colour is stored as HTML text, e.g. RGB(255, 128, 0) becomes "#FF8000".
             MetroTextBox1.Text = ColorTranslator.ToHtml(ColorDialog1.Color)
             MetroTextBox1.BackColor = ColorDialog1.Color
@@ -42,7 +41,7 @@ Public Class Parametre
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim msg As String = MsgBox("voulez vous enregistre les modification", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "confiramation")
+        Dim msg As MsgBoxResult = MsgBox("voulez vous enregistre les modification", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "confiramation")
         If msg = MsgBoxResult.Yes Then
             ' Yes saves through Button1_Click before closing. Cancel leaves the form open with
             ' nothing saved.
@@ -75,8 +74,7 @@ Public Class Parametre
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        Dim a = ColorDialog1.ShowDialog()
-        If a = Windows.Forms.DialogResult.OK Then
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             tx_FontColor.Text = ColorTranslator.ToHtml(ColorDialog1.Color)
             tx_FontColor.BackColor = ColorDialog1.Color
             My.Settings.fcolor = ColorTranslator.ToHtml(ColorDialog1.Color)
